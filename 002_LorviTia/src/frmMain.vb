@@ -474,7 +474,11 @@ Public Class frmMain
             pPreview.StartPosition = FormStartPosition.CenterParent
             pPreview.ShowInTaskbar = True
             pPreview.Text = "TelviZa Notepad - Print Preview"
+            ' Mono's preview leaves its own controller on the document, so the one before is put
+            ' back for a later Print to reach the printer.
+            Dim controller As Drawing.Printing.PrintController = pDocument.PrintController
             pPreview.ShowDialog(Me)
+            pDocument.PrintController = controller
 
         Catch ex As System.Exception
             MessageBox.Show(ex.Message, ex.Source, MessageBoxButtons.OK, MessageBoxIcon.Error)
