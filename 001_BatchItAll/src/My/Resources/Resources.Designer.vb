@@ -141,5 +141,12 @@ Namespace My.Resources
                 Return CType(obj,System.Drawing.Bitmap)
             End Get
         End Property
+        
+        Friend ReadOnly Property telviza() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("telviza", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
     End Module
 End Namespace
