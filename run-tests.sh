@@ -4,7 +4,7 @@
 set -o pipefail
 cd "$(dirname "$0")"
 dotnet build 002_LorviTia/tests -nologo -v q && dotnet build 001_BatchItAll/tests -nologo -v q || exit 1
-runner=$HOME/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe
+runner=$(dotnet nuget locals global-packages -l | sed "s/^global-packages: //")xunit.runner.console/2.9.3/tools/net48/xunit.console.exe
 log=$(mktemp)
 xvfb-run -a bash -c "openbox >/dev/null 2>&1 & mono $runner 002_LorviTia/tests/bin/Debug/net48/LorviTia.Tests.dll 001_BatchItAll/tests/bin/Debug/net48/BatchItAll.Tests.dll -parallel none" | tee "$log"
 status=$?

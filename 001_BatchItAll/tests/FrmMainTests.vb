@@ -48,6 +48,7 @@ Public Class FrmMainTests
         main.txtPad.Select(11, 0)
         main.msMnuColorPicker.PerformClick()
         Dim picker As BatchItAll.ColorControl = App.Forms.ColorControl
+        Assert.True(picker.Visible)
         picker.Button31.PerformClick()
         picker.Button10.PerformClick()
         Modal.WaitFor(Function() picker.ColorCode.Text = "color 1e")
@@ -66,6 +67,7 @@ Public Class FrmMainTests
         File.WriteAllText(script, "echo converted")
         main.msMnuConverter.PerformClick()
         Dim converter As BatchItAll.Converter = App.Forms.Converter
+        Assert.True(converter.Visible)
         Modal.Answer("Open", script)
         converter.Button1.PerformClick()
         Assert.Equal(script, converter.TextBox1.Text)
@@ -144,6 +146,7 @@ Public Class FrmMainTests
         main.txtPad.Text = "set a=1" & vbCrLf & "set b=2"
         main.msMnuReplace.PerformClick()
         Dim search As BatchItAll.frmSearch = App.Forms.frmSearch
+        Assert.True(search.Visible)
         search.txtFind.Text = "SET"
         search.btnFindNext.PerformClick()
         Assert.Equal((0, 3), (main.txtPad.SelectionStart, main.txtPad.SelectionLength))

@@ -235,6 +235,7 @@ Public Class FrmMainTests
         Type("Cat cat CAT dog")
         main.msMnuReplace.PerformClick()
         Dim search As LorviTia.frmSearch = App.Forms.frmSearch
+        Assert.True(search.Visible)
         search.txtFind.Text = "cat"
         search.btnFindNext.PerformClick()
         search.btnFindNext.PerformClick()
