@@ -4,8 +4,8 @@ Imports System.Reflection
 ''' <summary>
 ''' Answers the modal windows (message boxes, input boxes, file, font and print dialogs) that a
 ''' form opens, from a timer on the test's own thread, the way a user would: it types the text
-''' into the window's first editable field (or picks it in a list) and clicks the named button. What each window said is
-''' kept in Said.
+''' into the window's first editable field (or picks it in a list) and clicks the named button.
+''' What each window said is kept in Said.
 ''' </summary>
 Public Module Modal
     Public ReadOnly Said As New List(Of String)
