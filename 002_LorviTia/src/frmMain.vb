@@ -474,9 +474,11 @@ Public Class frmMain
             pPreview.StartPosition = FormStartPosition.CenterParent
             pPreview.ShowInTaskbar = True
             pPreview.Text = "TelviZa Notepad - Print Preview"
-            ' Mono's preview leaves its own controller on the document, so the one before is put
-            ' back for a later Print to reach the printer.
+            ' Mono's preview keeps a controller that a Print left on the document and prints through
+            ' it, and leaves its own there afterwards. So the document has none while previewing,
+            ' and the one before is put back for a later Print to reach the printer.
             Dim controller As Drawing.Printing.PrintController = pDocument.PrintController
+            pDocument.PrintController = Nothing
             pPreview.ShowDialog(Me)
             pDocument.PrintController = controller
 

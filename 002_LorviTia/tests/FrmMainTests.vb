@@ -164,6 +164,20 @@ Public Class FrmMainTests
                           Return printed.Contains(stamp)
                       End Function, 60)
         Assert.Contains(stamp, printed)
+
+        ' A preview after a Print draws the text without printing it, and a Print after that
+        ' still reaches the printer. CUPS takes jobs in turn, so a job from the preview would
+        ' land before the last one.
+        Type(stamp & " previewed")
+        Modal.Answer(Nothing)
+        main.tsMnuPrintPreview.PerformClick()
+        Modal.WaitFor(Function() pages.Last.EndsWith("previewed"))
+        Assert.Equal(stamp & " previewed", pages.Last)
+        Type(stamp & " printed again")
+        Modal.Answer("OK")
+        main.tsMnuPrint.PerformClick()
+        Modal.WaitFor(Function() Directory.GetFiles(pdfs, "*.pdf").Except(before).Any(Function(pdf) PdfText(pdf).Contains("printed again")), 60)
+        Assert.Equal(2, Directory.GetFiles(pdfs, "*.pdf").Except(before).Count())
     End Sub
 
     Private Shared Function PdfText(ByVal pdf As String) As String
