@@ -280,7 +280,8 @@ Public Class frmMain
 
             If selLen > 0 Then
                 selPos = txtPad.SelectionStart
-                txtPad.Text = txtPad.Text.Remove(txtPad.SelectionStart, txtPad.SelectionLength)
+                ' SelectedText's length, as Mono's SelectionLength counts more per line break.
+                txtPad.Text = txtPad.Text.Remove(txtPad.SelectionStart, txtPad.SelectedText.Length)
                 ' Reassigning Text moves the caret to the start, so the saved position is put
                 ' back.
                 txtPad.SelectionStart = selPos

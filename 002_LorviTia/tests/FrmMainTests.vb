@@ -227,6 +227,12 @@ Public Class FrmMainTests
         main.txtPad.Select(2, 0)
         main.tsMnuDelete.PerformClick()
         Assert.Equal("af", main.txtPad.Text)
+
+        Type("ab" & vbCrLf & "cd")
+        main.msMnuSelectAll.PerformClick()
+        main.tsMnuDelete.PerformClick()
+        Assert.Equal("", main.txtPad.Text)
+        Assert.Empty(Modal.Said)
     End Sub
 
     <Fact>
