@@ -63,6 +63,8 @@ Public Class frmSearch
                 frmMain.txtPad.Select(location, txtFind.TextLength)
                 frmMain.txtPad.ScrollToCaret()
                 frmMain.txtPad.SelectedText = txtReplace.Text
+                counter += 1
+                Me.Text = "Find/Search and Replace - Replaced: " & counter.ToString & " occurances"
             Else
                 If counter = 0 Then
                     MessageBox.Show("Your doument doesn't appear to have any accurances of: " & txtFind.Text, " None Found", MessageBoxButtons.OK, MessageBoxIcon.None)
@@ -70,8 +72,6 @@ Public Class frmSearch
                     MessageBox.Show("Finished searching your document for: " & txtFind.Text & vbNewLine & vbNewLine & "Found and Replaced: " & counter.ToString & " accurances.", " Finished Replace All", MessageBoxButtons.OK, MessageBoxIcon.None)
                 End If
             End If
-            counter += 1
-            Me.Text = "Find/Search and Replace - Replaced: " & counter.ToString & " occurances"
         Loop Until location < 0 OrElse cancel = True
     End Sub
 

@@ -156,5 +156,6 @@ Public Class FrmMainTests
         search.btnReplaceAll.PerformClick()
         Assert.Equal("setx a=1" & vbCrLf & "setx b=2", main.txtPad.Text)
         Assert.EndsWith("Found and Replaced: 2 accurances.", Modal.Said.Single)
+        Assert.Equal("Find/Search and Replace - Replaced: 2 occurances", search.Text)
     End Sub
 End Class

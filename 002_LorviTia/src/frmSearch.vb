@@ -59,17 +59,17 @@ Public Class frmSearch
                 frmMain.txtPad.Select(intIndex, txtFind.TextLength)
                 frmMain.txtPad.ScrollToCaret()
                 frmMain.txtPad.SelectedText = txtReplace.Text
+                i += 1
+                Me.Text = "Find/Search and Replace" + " - Replaced: " + i.ToString + " occurances"
             Else
                 If (i = 0) Then
                     MessageBox.Show("Your doument doesn't appear to have any accurances of: " + txtFind.Text, " None Found", MessageBoxButtons.OK, MessageBoxIcon.None)
                 Else
                     ' Here i equals the number of replacements made, because it is only
-                    ' incremented after each pass.
+                    ' incremented after each replacement.
                     MessageBox.Show("Finished searching your document for: " + txtFind.Text + vbNewLine + vbNewLine + "Found and Replaced: " + i.ToString + " accurances.", " Finished Replace All", MessageBoxButtons.OK, MessageBoxIcon.None)
                 End If
             End If
-            i += 1
-            Me.Text = "Find/Search and Replace" + " - Replaced: " + i.ToString + " occurances"
         Loop While ((intIndex >= 0) AndAlso (cancel <> True))
     End Sub
 

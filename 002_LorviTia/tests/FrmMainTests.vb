@@ -269,12 +269,14 @@ Public Class FrmMainTests
         Modal.Answer("OK")
         search.btnReplaceAll.PerformClick()
         Assert.Equal("Cat dog CAT dog", main.txtPad.Text)
+        Assert.Equal("Find/Search and Replace", search.Text)
         search.chkMatchCase.Checked = False
         Modal.Answer("OK")
         search.btnReplaceAll.PerformClick()
         Assert.Equal("dog dog dog dog", main.txtPad.Text)
         Assert.StartsWith("Your doument doesn't appear", Modal.Said(0))
         Assert.EndsWith("Found and Replaced: 2 accurances.", Modal.Said(1))
+        Assert.Equal("Find/Search and Replace - Replaced: 2 occurances", search.Text)
 
         search.chkEnable.Checked = True
         Assert.Equal(AutoCompleteMode.Suggest, search.txtFind.AutoCompleteMode)
