@@ -141,7 +141,8 @@ Public Class FrmMainTests
         Dim pdfs As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
         Directory.CreateDirectory(pdfs)
         Dim before As String() = Directory.GetFiles(pdfs, "*.pdf")
-        Dim stamp As String = "Printed " & Path.GetFileName(folder)
+        ' In digits, as pdftotext reads "fi", "fl" and "ff" back as ligatures.
+        Dim stamp As String = "Printed " & Now.Ticks
         Type(stamp)
 
         Modal.Answer(Nothing)
