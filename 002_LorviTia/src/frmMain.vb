@@ -25,6 +25,8 @@ Public Class frmMain
 
             If DialogResult = Windows.Forms.DialogResult.Yes Then
                 msMnuSave.PerformClick()
+                ' A cancelled Save As leaves the document modified, and the form open.
+                e.Cancel = txtPad.Modified
             ElseIf DialogResult = Windows.Forms.DialogResult.No Then
                 ' No returns without cancelling, so the form closes and the edits are dropped.
                 Exit Sub
@@ -139,8 +141,8 @@ Public Class frmMain
             f = Nothing
         Else
             'Prompts the user for the filename before saving the file.
+            ' Save As clears Modified once it has written; a cancelled dialog leaves it set.
             msMnuSaveAs.PerformClick()
-            txtPad.Modified = False
         End If
     End Sub
 
@@ -180,10 +182,9 @@ Public Class frmMain
 
             If DialogResult = Windows.Forms.DialogResult.Yes Then
                 msMnuSave.PerformClick()
-                savedToFile = False
+                ' Once saved, Open runs again on the unmodified document and shows its dialog.
+                If Not txtPad.Modified Then msMnuOpen.PerformClick()
             ElseIf DialogResult = Windows.Forms.DialogResult.No Then
-                savedToFile = True
-
                 Dim OpenFile As New OpenFileDialog
                 With OpenFile
                     .Filter = "Text Files (*.doc, *.txt)|*.doc;*.txt|All Files (*.*)|*.*"
@@ -207,8 +208,7 @@ Public Class frmMain
                 End With
             End If
         Else
-            savedToFile = True
-
+            ' savedToFile is set only once a file is opened, so a cancelled dialog keeps it.
             Dim OpenFile As New OpenFileDialog
             With OpenFile
                 .Filter = "Text Files (*.doc, *.txt)|*.doc;*.txt|All Files (*.*)|*.*"
@@ -258,7 +258,8 @@ Public Class frmMain
             ' Cancel matches neither branch and leaves the document untouched.
             If DialogResult = Windows.Forms.DialogResult.Yes Then
                 msMnuSave.PerformClick()
-                savedToFile = False
+                ' Once saved, New runs again on the unmodified document and clears it.
+                If Not txtPad.Modified Then msMnuNew.PerformClick()
             ElseIf DialogResult = Windows.Forms.DialogResult.No Then
                 txtPad.Clear()
                 savedToFile = False

@@ -75,6 +75,12 @@ Public Class FrmMainTests
 
         main.tsBtnNew.PerformClick()
         Assert.Equal("", main.txtPad.Text)
+
+        ' After New, a closed Open dialog leaves Save to ask for a file, not to write the last one.
+        main.tsBtnOpen.PerformClick()
+        Type("new text")
+        main.tsBtnSave.PerformClick()
+        Assert.Equal("from disk and more", File.ReadAllText(other))
     End Sub
 
     <Fact>
@@ -92,6 +98,15 @@ Public Class FrmMainTests
         Modal.Answer("Save", saved)
         main.msMnuNew.PerformClick()
         Assert.Equal("draft", File.ReadAllText(saved))
+        Assert.Equal("", main.txtPad.Text)
+
+        Dim second As String = Path.Combine(folder, "second.txt")
+        Type("draft two")
+        Modal.Answer("Yes")
+        Modal.Answer("Save", second)
+        main.msMnuOpen.PerformClick()
+        Assert.Equal("draft two", File.ReadAllText(second))
+        Assert.Equal("Select the Path and File of the Document.", Modal.Said.Last)
 
         Type("dropped")
         Modal.Answer("No")
@@ -103,13 +118,19 @@ Public Class FrmMainTests
         Modal.Answer("No")
         main.msMnuNew.PerformClick()
         Assert.Equal("", main.txtPad.Text)
-        Assert.Equal(4, Modal.Said.Where(Function(s) s.StartsWith("The document has changed")).Count())
+        Assert.Equal(5, Modal.Said.Where(Function(s) s.StartsWith("The document has changed")).Count())
     End Sub
 
     <Fact>
     Public Sub ClosingAModifiedDocumentAsksAndExitGoesThroughIt()
         Dim saved As String = Path.Combine(folder, "saved.txt")
+        ' Yes, then a closed Save As dialog, keeps the window and the edits.
         Type("kept")
+        Modal.Answer("Yes")
+        main.msMnuExit.PerformClick()
+        Assert.False(main.IsDisposed)
+        Assert.True(main.txtPad.Modified)
+
         Modal.Answer("Save", saved)
         main.msMnuSave.PerformClick()
 
@@ -122,7 +143,7 @@ Public Class FrmMainTests
         main.msMnuExit.PerformClick()
         Assert.True(main.IsDisposed)
         Assert.Equal("kept twice", File.ReadAllText(saved))
-        Assert.Equal(2, Modal.Said.Where(Function(s) s.StartsWith("The document has been modified")).Count())
+        Assert.Equal(3, Modal.Said.Where(Function(s) s.StartsWith("The document has been modified")).Count())
 
         Dim second As LorviTia.frmMain = App.Forms.frmMain
         second.Show()
