@@ -11,9 +11,9 @@ Public Class frmSearch
 
     Private Sub btnFindNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFindNext.Click
         Try
-            ' IndexOf throws if the start index is past the end of the text. The clamp at the end
-            ' of this method keeps cursorPosition within range after the editor text shrinks.
-            Dim foundTextIndex As Integer = frmMain.txtPad.Text.IndexOf(txtFind.Text, cursorPosition, strCompare)
+            ' IndexOf throws if the start index is past the end of the text. The editor text can
+            ' shrink between clicks, so the search starts no later than its end.
+            Dim foundTextIndex As Integer = frmMain.txtPad.Text.IndexOf(txtFind.Text, Math.Min(cursorPosition, frmMain.txtPad.TextLength), strCompare)
 
             If foundTextIndex <> (-1) Then
                 frmMain.txtPad.Focus()

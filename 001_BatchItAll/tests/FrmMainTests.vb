@@ -157,5 +157,11 @@ Public Class FrmMainTests
         Assert.Equal("setx a=1" & vbCrLf & "setx b=2", main.txtPad.Text)
         Assert.EndsWith("Found and Replaced: 2 accurances.", Modal.Said.Single)
         Assert.Equal("Find/Search and Replace - Replaced: 2 occurances", search.Text)
+
+        ' Find Next after the text shrank below the last match searches to its end, with no error.
+        search.btnFindNext.PerformClick()
+        main.txtPad.Text = "set"
+        search.btnFindNext.PerformClick()
+        Assert.StartsWith("Search cannot find", Modal.Said.Last)
     End Sub
 End Class

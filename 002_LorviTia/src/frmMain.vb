@@ -553,9 +553,9 @@ Public Class frmMain
 
             ' Searching from one past the selection start skips the current match but still finds
             ' overlapping ones. In "aaa" with "aa", Find stops at 0 and Find Next at 1. With no
-            ' further match the selection stays put. A caret at the very end puts the start index
-            ' past the text, and the Catch below reports that error.
-            searchIndex = searchTxt.IndexOf(searchString, txtPad.SelectionStart + 1)
+            ' further match the selection stays put. A caret at the very end searches from the end,
+            ' as IndexOf throws for a start index past the text.
+            searchIndex = searchTxt.IndexOf(searchString, Math.Min(txtPad.SelectionStart + 1, searchTxt.Length))
             If searchIndex > -1 Then
                 txtPad.SelectionStart = searchIndex
                 txtPad.SelectionLength = searchString.Length

@@ -6,7 +6,9 @@ Public Class frmSearch
 
     Private Sub btnFindNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFindNext.Click
         Try
-            Dim intStart As Integer = frmMain.txtPad.Text.IndexOf(txtFind.Text, cursorPosition, strCompare)
+            ' The text can have shrunk since the last click, so the search starts no later than
+            ' its end.
+            Dim intStart As Integer = frmMain.txtPad.Text.IndexOf(txtFind.Text, Math.Min(cursorPosition, frmMain.txtPad.TextLength), strCompare)
             If Not (intStart = -1) Then
                 frmMain.txtPad.Focus()
                 frmMain.txtPad.Select(intStart, txtFind.TextLength)

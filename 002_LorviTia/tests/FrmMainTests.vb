@@ -270,6 +270,11 @@ Public Class FrmMainTests
         ' With no further match the selection stays where it is.
         main.msMnuFindNext.PerformClick()
         Assert.Equal((12, 3), (main.txtPad.SelectionStart, main.txtPad.SelectionLength))
+
+        ' A caret at the very end finds nothing more, with no error.
+        main.txtPad.Select(main.txtPad.TextLength, 0)
+        main.msMnuFindNext.PerformClick()
+        Assert.Single(Modal.Said)
     End Sub
 
     <Fact>
@@ -318,16 +323,21 @@ Public Class FrmMainTests
         search.btnFindNext.PerformClick()
         Assert.Equal(3, main.txtPad.SelectionStart)
 
+        ' A text shortened below the last match is searched to its end, with no error.
+        Type("ab")
+        search.btnFindNext.PerformClick()
+        Assert.StartsWith("Search cannot find", Modal.Said.Last)
+
         Modal.Answer("Yes")
         search.btnFindNext.PerformClick()
         Assert.Equal(0, main.txtPad.SelectionStart)
         Assert.All(Modal.Said, Sub(s) Assert.StartsWith("Search cannot find: ""ab""", s))
 
         ' Replace leaves a selection alone that no longer matches the find text.
-        main.txtPad.Select(1, 2)
+        main.txtPad.Select(1, 1)
         search.txtReplace.Text = "x"
         search.btnReplace.PerformClick()
-        Assert.Equal("ab ab", main.txtPad.Text)
+        Assert.Equal("ab", main.txtPad.Text)
     End Sub
 
     <Fact>
