@@ -83,7 +83,7 @@ Public Class frmSearch
 #End Region
 
     Private Sub frmSearch_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        If String.IsNullOrEmpty(frmMain.searchString) Or txtFind.Text = Nothing Then
+        If String.IsNullOrEmpty(frmMain.searchString) Or txtFind.Text <> Nothing Then
             btnFindNext.Enabled = False
         Else
             txtFind.Text = frmMain.searchString

@@ -144,10 +144,11 @@ Public Class FrmMainTests
     <Fact>
     Public Sub FindAndReplaceWorkOnThisProgramsEditor()
         main.txtPad.Text = "set a=1" & vbCrLf & "set b=2"
+        main.searchString = "SET"
         main.msMnuReplace.PerformClick()
         Dim search As BatchItAll.frmSearch = App.Forms.frmSearch
         Assert.True(search.Visible)
-        search.txtFind.Text = "SET"
+        Assert.Equal("SET", search.txtFind.Text)
         search.btnFindNext.PerformClick()
         Assert.Equal((0, 3), (main.txtPad.SelectionStart, main.txtPad.SelectionLength))
 

@@ -81,7 +81,7 @@ Public Class frmSearch
     End Sub
 
     Private Sub frmSearch_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        If (Not String.IsNullOrEmpty(frmMain.searchString) And Not txtFind.Text = Nothing) = True Then
+        If (Not String.IsNullOrEmpty(frmMain.searchString) And txtFind.Text = Nothing) = True Then
             txtFind.Text = frmMain.searchString
             btnFindNext.Enabled = True
         Else
