@@ -11,6 +11,10 @@ Public Class frmMain
     ''' Holds the last Find string so Find Next can search for it again.
     ''' </summary>
     Public searchString As String = DBNull.Value.ToString()
+    ''' <summary>
+    ''' How many characters of the text the pages so far have printed.
+    ''' </summary>
+    Private printedChars As Integer
 
 #Region "APPLICATION"
     Private Sub frmMain_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
@@ -451,7 +455,8 @@ Public Class frmMain
         Try
             pDocument.DocumentName = Me.Text
             pDLG.Document = pDocument
-            pDocument.PrinterSettings.PrintFileName = savedFilename
+            ' Printing to a file writes beside the document under .prn, never over the document.
+            pDocument.PrinterSettings.PrintFileName = Path.ChangeExtension(savedFilename, ".prn")
 
             ' The document prints only when the dialog returns OK.
             If pDLG.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
@@ -505,14 +510,24 @@ Public Class frmMain
 
     End Sub
 
+    Private Sub pDocument_BeginPrint(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles pDocument.BeginPrint
+        ' Each print and preview starts at the top of the text.
+        printedChars = 0
+    End Sub
+
     Private Sub pDocument_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles pDocument.PrintPage
         'Start print functionality
         Try
             Dim p As New System.Drawing.SolidBrush(txtPad.ForeColor)
-            e.Graphics.DrawString(txtPad.Text, txtPad.Font, p, 0, 0)
-            ' False ends the job after this one page, so the whole text is drawn once from the
-            ' top-left corner.
-            e.HasMorePages = False
+            Dim chars, lines As Integer
+            ' A page holds the whole lines that fit inside its margins, from where the last page
+            ' ended.
+            e.Graphics.MeasureString(txtPad.Text.Substring(printedChars), txtPad.Font, e.MarginBounds.Size, StringFormat.GenericTypographic, chars, lines)
+            e.Graphics.DrawString(txtPad.Text.Substring(printedChars, chars), txtPad.Font, p, e.MarginBounds, StringFormat.GenericTypographic)
+            p.Dispose()
+            printedChars += chars
+            ' The job ends once the whole text is drawn.
+            e.HasMorePages = printedChars < txtPad.TextLength
 
         Catch ex As System.Exception
             MessageBox.Show(ex.Message, ex.Source, MessageBoxButtons.OK, MessageBoxIcon.Error)

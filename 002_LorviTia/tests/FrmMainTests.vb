@@ -164,12 +164,14 @@ Public Class FrmMainTests
         Dim before As String() = Directory.GetFiles(pdfs, "*.pdf")
         ' In digits, as pdftotext reads "fi", "fl" and "ff" back as ligatures.
         Dim stamp As String = "Printed " & Now.Ticks
-        Type(stamp)
+        ' Longer than a page, with the stamp on its last line.
+        Dim text As String = String.Concat(Enumerable.Repeat("line" & vbCrLf, 100)) & "End " & stamp
+        Type(text)
 
         Modal.Answer(Nothing)
         main.tsMnuPrintPreview.PerformClick()
-        Modal.WaitFor(Function() pages.Count > 0)
-        Assert.Equal(stamp, pages.First)
+        Modal.WaitFor(Function() pages.Count > 1)
+        Assert.Equal({text, text}, pages)
 
         Dim bottom As Integer = main.pDocument.DefaultPageSettings.Margins.Bottom
         Modal.Answer("OK", "10")
@@ -183,9 +185,9 @@ Public Class FrmMainTests
                           Dim pdf As String = Directory.GetFiles(pdfs, "*.pdf").Except(before).FirstOrDefault()
                           If pdf Is Nothing Then Return False
                           printed = PdfText(pdf)
-                          Return printed.Contains(stamp)
+                          Return printed.Contains("End " & stamp)
                       End Function, 60)
-        Assert.Contains(stamp, printed)
+        Assert.Contains("End " & stamp, printed)
 
         ' A preview after a Print draws the text without printing it, and a Print after that
         ' still reaches the printer. CUPS takes jobs in turn, so a job from the preview would
