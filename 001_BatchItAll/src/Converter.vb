@@ -11,18 +11,25 @@ Public Class Converter
 
         If ComboBox1.Text = "" Then
             MsgBox("No file type selected")
-        Else : If MsgBox(" Convert to a " & filetype & " file?") Then
+            ' The form stays open for a type to be chosen.
+            Exit Sub
+        Else : If MsgBox(" Convert to a " & filetype & " file?", MsgBoxStyle.OkCancel) = MsgBoxResult.Ok Then
                 ' Drops the extension from the path: C:\a\report.txt (15 chars, extension 4) keeps
                 ' the first 11, C:\a\report.
                 strname = Mid(TextBox1.Text, 1, Len(TextBox1.Text) - Len(System.IO.Path.GetExtension(TextBox1.Text)))
 
-                ' The bytes are copied unchanged; only the extension differs.
-                FileSystem.FileCopy(TextBox1.Text, strname & filetype)
+                ' The bytes are copied unchanged; only the extension differs. A file that cannot be
+                ' copied, such as a missing one, is reported instead.
+                Try
+                    FileSystem.FileCopy(TextBox1.Text, strname & filetype)
 
-                MsgBox("File Conversion Complete!")
+                    MsgBox("File Conversion Complete!")
+                Catch ex As Exception
+                    MsgBox(ex.Message)
+                End Try
             End If
         End If
-        ' Runs in every branch, even when no type was chosen.
+        ' Runs once a conversion is done, cancelled or reported as failed.
         Me.Close()
     End Sub
 

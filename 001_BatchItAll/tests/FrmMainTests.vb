@@ -82,7 +82,7 @@ Public Class FrmMainTests
     End Sub
 
     <Fact>
-    Public Sub ConverterWithNoTypeChosenSaysSoAndCopiesNothing()
+    Public Sub ConverterWithNoTypeOrNoFileSaysSoAndCopiesNothing()
         Dim script As String = Path.Combine(folder, "job.txt")
         File.WriteAllText(script, "echo")
         main.msMnuConverter.PerformClick()
@@ -92,7 +92,15 @@ Public Class FrmMainTests
         converter.Button2.PerformClick()
         Assert.Equal({"No file type selected"}, Modal.Said)
         Assert.Equal({script}, Directory.GetFiles(folder))
-        Assert.True(converter.IsDisposed)
+        Assert.False(converter.IsDisposed)
+
+        ' A file that is not there is reported, and the program goes on.
+        converter.TextBox1.Text = Path.Combine(folder, "missing.txt")
+        converter.ComboBox1.Text = ".bat"
+        Modal.Answer("OK")
+        converter.Button2.PerformClick()
+        Assert.Contains("missing.txt", Modal.Said.Last)
+        Assert.Equal({script}, Directory.GetFiles(folder))
     End Sub
 
     <Fact>
