@@ -1,9 +1,10 @@
 Public Class frmDateTime
 
     Private Sub frmDateTime_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Rebuilt from whole fields so fractions of a second are dropped and every format shows
-        ' whole seconds.
-        Dim currentDate As Date = New Date(Now.Year, Now.Month, Now.Day, Now.Hour, Now.Minute, Now.Second)
+        ' Rebuilt from whole fields of one reading of the clock, so fractions of a second are
+        ' dropped and every format shows whole seconds.
+        Dim clock As Date = Now
+        Dim currentDate As Date = New Date(clock.Year, clock.Month, clock.Day, clock.Hour, clock.Minute, clock.Second)
         Dim re As String() = Nothing
         ' Uses the current culture, and the times stay fixed at load.
         re = currentDate.GetDateTimeFormats
