@@ -25,9 +25,9 @@ Partial Class FileSize
         Me.Label1 = New System.Windows.Forms.Label
         Me.BitsLbl = New System.Windows.Forms.Label
         Me.BytesLbl = New System.Windows.Forms.Label
-        Me.KbitsLbl = New System.Windows.Forms.Label
-        Me.MbitsLbl = New System.Windows.Forms.Label
-        Me.GbitsLbl = New System.Windows.Forms.Label
+        Me.KbytesLbl = New System.Windows.Forms.Label
+        Me.MbytesLbl = New System.Windows.Forms.Label
+        Me.GbytesLbl = New System.Windows.Forms.Label
         Me.Button1 = New System.Windows.Forms.Button
         Me.SuspendLayout()
         '
@@ -58,32 +58,32 @@ Partial Class FileSize
         Me.BytesLbl.TabIndex = 2
         Me.BytesLbl.Text = "Label3"
         '
-        'KbitsLbl
+        'KbytesLbl
         '
-        Me.KbitsLbl.AutoSize = True
-        Me.KbitsLbl.Location = New System.Drawing.Point(129, 68)
-        Me.KbitsLbl.Name = "KbitsLbl"
-        Me.KbitsLbl.Size = New System.Drawing.Size(39, 13)
-        Me.KbitsLbl.TabIndex = 3
-        Me.KbitsLbl.Text = "Label4"
+        Me.KbytesLbl.AutoSize = True
+        Me.KbytesLbl.Location = New System.Drawing.Point(129, 68)
+        Me.KbytesLbl.Name = "KbytesLbl"
+        Me.KbytesLbl.Size = New System.Drawing.Size(39, 13)
+        Me.KbytesLbl.TabIndex = 3
+        Me.KbytesLbl.Text = "Label4"
         '
-        'MbitsLbl
+        'MbytesLbl
         '
-        Me.MbitsLbl.AutoSize = True
-        Me.MbitsLbl.Location = New System.Drawing.Point(129, 91)
-        Me.MbitsLbl.Name = "MbitsLbl"
-        Me.MbitsLbl.Size = New System.Drawing.Size(39, 13)
-        Me.MbitsLbl.TabIndex = 4
-        Me.MbitsLbl.Text = "Label5"
+        Me.MbytesLbl.AutoSize = True
+        Me.MbytesLbl.Location = New System.Drawing.Point(129, 91)
+        Me.MbytesLbl.Name = "MbytesLbl"
+        Me.MbytesLbl.Size = New System.Drawing.Size(39, 13)
+        Me.MbytesLbl.TabIndex = 4
+        Me.MbytesLbl.Text = "Label5"
         '
-        'GbitsLbl
+        'GbytesLbl
         '
-        Me.GbitsLbl.AutoSize = True
-        Me.GbitsLbl.Location = New System.Drawing.Point(129, 113)
-        Me.GbitsLbl.Name = "GbitsLbl"
-        Me.GbitsLbl.Size = New System.Drawing.Size(39, 13)
-        Me.GbitsLbl.TabIndex = 5
-        Me.GbitsLbl.Text = "Label6"
+        Me.GbytesLbl.AutoSize = True
+        Me.GbytesLbl.Location = New System.Drawing.Point(129, 113)
+        Me.GbytesLbl.Name = "GbytesLbl"
+        Me.GbytesLbl.Size = New System.Drawing.Size(39, 13)
+        Me.GbytesLbl.TabIndex = 5
+        Me.GbytesLbl.Text = "Label6"
         '
         'Button1
         '
@@ -100,9 +100,9 @@ Partial Class FileSize
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(225, 140)
         Me.Controls.Add(Me.Button1)
-        Me.Controls.Add(Me.GbitsLbl)
-        Me.Controls.Add(Me.MbitsLbl)
-        Me.Controls.Add(Me.KbitsLbl)
+        Me.Controls.Add(Me.GbytesLbl)
+        Me.Controls.Add(Me.MbytesLbl)
+        Me.Controls.Add(Me.KbytesLbl)
         Me.Controls.Add(Me.BytesLbl)
         Me.Controls.Add(Me.BitsLbl)
         Me.Controls.Add(Me.Label1)
@@ -119,8 +119,8 @@ Partial Class FileSize
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents BitsLbl As System.Windows.Forms.Label
     Friend WithEvents BytesLbl As System.Windows.Forms.Label
-    Friend WithEvents KbitsLbl As System.Windows.Forms.Label
-    Friend WithEvents MbitsLbl As System.Windows.Forms.Label
-    Friend WithEvents GbitsLbl As System.Windows.Forms.Label
+    Friend WithEvents KbytesLbl As System.Windows.Forms.Label
+    Friend WithEvents MbytesLbl As System.Windows.Forms.Label
+    Friend WithEvents GbytesLbl As System.Windows.Forms.Label
     Friend WithEvents Button1 As System.Windows.Forms.Button
 End Class

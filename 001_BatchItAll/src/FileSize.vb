@@ -10,18 +10,18 @@ Public Class FileSize
     ''' <summary>
     ''' Decimal divisors: 2,500 characters give 2.5 kilobytes.
     ''' </summary>
-    Dim kbits As Object = fsize / 1000
-    Dim mbits As Object = fsize / 1000000
-    Dim gbits As Object = fsize / 1000000000
+    Dim kbytes As Object = fsize / 1000
+    Dim mbytes As Object = fsize / 1000000
+    Dim gbytes As Object = fsize / 1000000000
 
 
     Private Sub FileSize_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         BitsLbl.Text = FormatNumber(bits) & " Bits"
         BytesLbl.Text = FormatNumber(bytes) & " Bytes"
-        KbitsLbl.Text = FormatNumber(kbits) & " Kilobytes"
-        MbitsLbl.Text = FormatNumber(mbits) & " Megabytes"
-        GbitsLbl.Text = FormatNumber(gbits) & " Gigabytes"
+        KbytesLbl.Text = FormatNumber(kbytes) & " Kilobytes"
+        MbytesLbl.Text = FormatNumber(mbytes) & " Megabytes"
+        GbytesLbl.Text = FormatNumber(gbytes) & " Gigabytes"
 
     End Sub
 

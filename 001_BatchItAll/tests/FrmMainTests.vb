@@ -109,7 +109,7 @@ Public Class FrmMainTests
         main.msMnuFileSize.PerformClick()
         Dim size As BatchItAll.FileSize = App.Forms.FileSize
         Assert.Equal({FormatNumber(20000) & " Bits", FormatNumber(2500) & " Bytes", FormatNumber(2.5) & " Kilobytes", FormatNumber(0.0025) & " Megabytes", FormatNumber(0.0000025) & " Gigabytes"},
-                     {size.BitsLbl.Text, size.BytesLbl.Text, size.KbitsLbl.Text, size.MbitsLbl.Text, size.GbitsLbl.Text})
+                     {size.BitsLbl.Text, size.BytesLbl.Text, size.KbytesLbl.Text, size.MbytesLbl.Text, size.GbytesLbl.Text})
         size.Button1.PerformClick()
         Assert.True(size.IsDisposed)
     End Sub
