@@ -34,7 +34,6 @@ Public Class Converter
     End Sub
 
     Private Sub OpenFileDialog1_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFileDialog1.FileOk
-        Dim oFile As String = OpenFileDialog1.FileName
-        TextBox1.Text = oFile
+        TextBox1.Text = OpenFileDialog1.FileName
     End Sub
 End Class

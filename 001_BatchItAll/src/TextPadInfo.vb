@@ -1,11 +1,11 @@
 Public Class TextPadInfo
-    Private directory = CurDir().ToString
+    Private directory = CurDir()
     Private compmem = My.Computer.Info.AvailablePhysicalMemory.ToString
     Private compvirmem = My.Computer.Info.AvailableVirtualMemory.ToString
     Private compuic = My.Computer.Info.InstalledUICulture.ToString
-    Private composname = My.Computer.Info.OSFullName.ToString
-    Private compplat = My.Computer.Info.OSPlatform.ToString
-    Private composver = My.Computer.Info.OSVersion.ToString
+    Private composname = My.Computer.Info.OSFullName
+    Private compplat = My.Computer.Info.OSPlatform
+    Private composver = My.Computer.Info.OSVersion
     Private comptotmem = My.Computer.Info.TotalPhysicalMemory.ToString
     Private comptotvirmem = My.Computer.Info.TotalVirtualMemory.ToString
 

@@ -5,11 +5,8 @@ Public Class frmDateTime
         ' dropped and every format shows whole seconds.
         Dim clock As Date = Now
         Dim currentDate As Date = New Date(clock.Year, clock.Month, clock.Day, clock.Hour, clock.Minute, clock.Second)
-        Dim re As String() = Nothing
         ' Uses the current culture, and the times stay fixed at load.
-        re = currentDate.GetDateTimeFormats
-
-        Me.lstFormats.Items.AddRange(re)
+        Me.lstFormats.Items.AddRange(currentDate.GetDateTimeFormats)
     End Sub
 
     Private Sub btnSelect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSelect.Click
