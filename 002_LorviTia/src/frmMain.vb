@@ -497,8 +497,7 @@ Public Class frmMain
     Private Sub tsMnuPageSetup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsMnuPageSetup.Click
         ' Displays the pages setup diaglog box for notepad
         Try
-            Dim pageSetting As New Drawing.Printing.PageSettings
-            pSetup.PageSettings = pageSetting
+            pSetup.PageSettings = New Drawing.Printing.PageSettings
             ' Binding the dialog to pDocument makes it edit that document's default page settings,
             ' which later printing and preview then use.
             pSetup.Document = pDocument
